@@ -1,0 +1,10 @@
+''' <summary>
+''' Layout and the animated title image come from InitializeComponent.
+''' </summary>
+Public NotInheritable Class SplashScreen1
+
+    Private Sub SplashScreen1_Load(sender As Object, e As EventArgs) Handles Me.Load
+
+    End Sub
+
+End Class
